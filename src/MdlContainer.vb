@@ -1,0 +1,31 @@
+Option Explicit On
+Option Strict On
+Imports Microsoft.VisualBasic
+Imports System.Windows.Forms
+
+Module MdlContainer
+
+    Public Sub OpenList()
+        'Open last file.
+        Dim reader As New IO.StreamReader _
+                (My.Settings.LastFile)
+        Dim AllText As String
+        Dim CleanText As String
+        Dim strArray() As String
+        Dim itemt As String
+        Dim t As Integer
+        AllText = reader.ReadToEnd
+        reader.Close()
+        CleanText = AllText
+        ' Only CRLF splits lines, and empty entries are kept, so a trailing newline adds a blank
+        ' item.
+        strArray = CleanText.Split(New String() {vbCrLf}, StringSplitOptions.None)
+        For Each itemt In strArray
+
+            ' Existing entries are kept; each call appends.
+            FrmLists.Lst1.Items.Add(itemt)
+
+        Next
+    End Sub
+
+End Module
