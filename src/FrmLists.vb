@@ -18,7 +18,7 @@ Public Class FrmLists
 		Lst1.Items.Remove(Lst1.SelectedItem)
 	End Sub
 
-	Private Sub Lst1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Lst1.DoubleClick
+	Private Sub Lst1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Lst1.MouseDoubleClick
 		' Switching the mode to None and back clears the current selection.
 		Lst1.SelectionMode = SelectionMode.None
 		Lst1.SelectionMode = SelectionMode.One

@@ -85,6 +85,16 @@ Public Class FormTests
 	End Sub
 
 	<Fact>
+	Public Sub DoubleClickOnTheListClearsTheSelection()
+		AddItems("milk")
+		Lists.Lst1.SelectedIndex = 0
+		' The list raises its double-click from the mouse's second release.
+		GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+			.Invoke(Lists.Lst1, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+		Assert.Equal(-1, Lists.Lst1.SelectedIndex)
+	End Sub
+
+	<Fact>
 	Public Sub ClearListEmptiesTheList()
 		AddItems("milk", "eggs")
 		Lists.BttnClear.PerformClick()
