@@ -63,6 +63,7 @@ Public Class FrmLists
 	Private Sub BttnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttnSave.Click
 		If SFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
 			Dim Sw As New StreamWriter(SFD.FileName)
+			Sw.NewLine = vbCrLf
 
 			' One line per item, matching the CRLF split used when opening.
 			For i = 0 To Lst1.Items.Count - 1

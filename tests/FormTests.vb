@@ -119,7 +119,7 @@ Public Class FormTests
 		Lists.SFD.FileName = ListFile
 		AcceptNextDialog()
 		Lists.BttnSave.PerformClick()
-		Assert.Equal({"milk", "eggs"}, IO.File.ReadAllLines(ListFile))
+		Assert.Equal("milk" & vbCrLf & "eggs" & vbCrLf, IO.File.ReadAllText(ListFile))
 	End Sub
 
 	<Fact>
