@@ -10,6 +10,7 @@ Public Class FrmName
 	Private Sub BttnLastClosed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttnLastClosed.Click
 		Try
 			OpenList()
+			FrmLists.Show()
 		Catch ex As Exception
 
 		End Try

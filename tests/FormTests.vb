@@ -134,6 +134,20 @@ Public Class FormTests
 	End Sub
 
 	<Fact>
+	Public Sub OpenLastClosedListOnTheStartWindowShowsTheListWindow()
+		Lists.Close()
+		My.Settings.LastFile = IO.Path.Combine(Folder, "none.txt")
+		My.Forms.FrmName.Show()
+		My.Forms.FrmName.BttnLastClosed.PerformClick()
+		Assert.False(My.Forms.FrmLists.Visible)
+		IO.File.WriteAllText(ListFile, "milk" & vbCrLf & "eggs")
+		My.Settings.LastFile = ListFile
+		My.Forms.FrmName.BttnLastClosed.PerformClick()
+		Assert.True(My.Forms.FrmLists.Visible)
+		Assert.Equal({"milk", "eggs"}, My.Forms.FrmLists.Lst1.Items.Cast(Of String).ToArray())
+	End Sub
+
+	<Fact>
 	Public Sub ExitClosesTheListWindow()
 		Lists.BttnClose.PerformClick()
 		Assert.True(Lists.IsDisposed)
