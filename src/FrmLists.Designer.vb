@@ -44,7 +44,7 @@ Partial Class FrmLists
 		'
 		'OFD
 		'
-		Me.OFD.DefaultExt = "Text Files|*.txt"
+		Me.OFD.DefaultExt = "txt"
 		Me.OFD.Filter = "Text Files|*.txt"
 		Me.OFD.SupportMultiDottedExtensions = True
 		'

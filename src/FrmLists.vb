@@ -13,9 +13,9 @@ Public Class FrmLists
 	End Sub
 
 	Private Sub BttnRemoveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttnRemoveItem.Click
-		' Remove drops the first item equal to the selected text, so with duplicate entries an
-		' earlier copy may go.
-		Lst1.Items.Remove(Lst1.SelectedItem)
+		If Lst1.SelectedItem IsNot Nothing Then
+			Lst1.Items.RemoveAt(Lst1.SelectedIndex)
+		End If
 	End Sub
 
 	Private Sub Lst1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Lst1.MouseDoubleClick
@@ -46,8 +46,9 @@ Public Class FrmLists
 			Dim Txt = Sr.ReadToEnd()
 			Sr.Close()
 			' StringSplitOptions.None keeps empty lines, and each line is appended to whatever the
-			' list already holds.
+			' list already holds. Save ends the last line too, so the empty piece after it is no item.
 			Dim Txtarray = Txt.Split(New String() {vbCrLf}, StringSplitOptions.None)
+			If Txtarray(UBound(Txtarray)) = "" Then ReDim Preserve Txtarray(UBound(Txtarray) - 1)
 
 			For Each Item As String In Txtarray
 				Lst1.Items.Add(Item)

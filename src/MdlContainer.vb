@@ -17,9 +17,10 @@ Module MdlContainer
         AllText = reader.ReadToEnd
         reader.Close()
         CleanText = AllText
-        ' Only CRLF splits lines, and empty entries are kept, so a trailing newline adds a blank
-        ' item.
+        ' Only CRLF splits lines, and empty entries are kept, but the empty piece after the last
+        ' line end is no item.
         strArray = CleanText.Split(New String() {vbCrLf}, StringSplitOptions.None)
+        If strArray(UBound(strArray)) = "" Then ReDim Preserve strArray(UBound(strArray) - 1)
         For Each itemt In strArray
 
             ' Existing entries are kept; each call appends.

@@ -103,7 +103,7 @@ Public Class FormTests
 
 	<Fact>
 	Public Sub OpenListAppendsEachLineAndKeepsThePath()
-		IO.File.WriteAllText(ListFile, "milk" & vbCrLf & "eggs")
+		IO.File.WriteAllText(ListFile, "milk" & vbCrLf & "eggs" & vbCrLf)
 		AddItems("bread")
 		Lists.OFD.FileName = ListFile
 		AcceptNextDialog()
@@ -127,10 +127,10 @@ Public Class FormTests
 		IO.File.WriteAllText(ListFile, "milk" & vbCrLf & "eggs" & vbCrLf)
 		My.Settings.LastFile = ListFile
 		Lists.BttnLastClosed.PerformClick()
-		Assert.Equal({"milk", "eggs", ""}, Items())
+		Assert.Equal({"milk", "eggs"}, Items())
 		My.Settings.LastFile = IO.Path.Combine(Folder, "none.txt")
 		Lists.BttnLastClosed.PerformClick()
-		Assert.Equal({"milk", "eggs", ""}, Items())
+		Assert.Equal({"milk", "eggs"}, Items())
 	End Sub
 
 	<Fact>
