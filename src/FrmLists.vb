@@ -1,7 +1,6 @@
 Imports System.IO 'Enables saving
 
 Public Class FrmLists
-	Dim Item
 
 	Private Sub BttnAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BttnAddItem.Click
 		' Empty text is never added, and clearing the box afterwards also disables Add through

@@ -13,7 +13,6 @@ Module MdlContainer
         Dim CleanText As String
         Dim strArray() As String
         Dim itemt As String
-        Dim t As Integer
         AllText = reader.ReadToEnd
         reader.Close()
         CleanText = AllText
