@@ -10,15 +10,13 @@ Module MdlContainer
         Dim reader As New IO.StreamReader _
                 (My.Settings.LastFile)
         Dim AllText As String
-        Dim CleanText As String
         Dim strArray() As String
         Dim itemt As String
         AllText = reader.ReadToEnd
         reader.Close()
-        CleanText = AllText
         ' Only CRLF splits lines, and empty entries are kept, but the empty piece after the last
         ' line end is no item.
-        strArray = CleanText.Split(New String() {vbCrLf}, StringSplitOptions.None)
+        strArray = AllText.Split(New String() {vbCrLf}, StringSplitOptions.None)
         If strArray(UBound(strArray)) = "" Then ReDim Preserve strArray(UBound(strArray) - 1)
         For Each itemt In strArray
 
